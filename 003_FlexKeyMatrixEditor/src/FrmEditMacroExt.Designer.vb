@@ -85,7 +85,7 @@ Partial Class FrmEditMacroExt
         'rbAtPress
         '
         Me.rbAtPress.AutoSize = True
-        Me.rbAtPress.Location = New System.Drawing.Point(160, 14)
+        Me.rbAtPress.Location = New System.Drawing.Point(190, 14)
         Me.rbAtPress.Name = "rbAtPress"
         Me.rbAtPress.TabIndex = 1
         Me.rbAtPress.Text = "@Press"
@@ -94,7 +94,7 @@ Partial Class FrmEditMacroExt
         'rbAtRelease
         '
         Me.rbAtRelease.AutoSize = True
-        Me.rbAtRelease.Location = New System.Drawing.Point(240, 14)
+        Me.rbAtRelease.Location = New System.Drawing.Point(310, 14)
         Me.rbAtRelease.Name = "rbAtRelease"
         Me.rbAtRelease.TabIndex = 2
         Me.rbAtRelease.Text = "@Release"
