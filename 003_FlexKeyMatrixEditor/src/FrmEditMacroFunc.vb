@@ -48,8 +48,10 @@ Public Class FrmEditMacroFunc
                 ' If no page button is checked, USBCode1 stays 0, which Load shows as Page 7 with
                 ' a high code of 0.
                 ScanCodeEntry.USBCode1 = 0
+                ' Set3 E0 is bit 6. It is stored with bit 7 so that the top two bits read &HC0,
+                ' which Load and the key rows take for a normal key, not for a function key.
                 If chkPS2Set3E0.Checked = True Then
-                    ScanCodeEntry.Flag = ScanCodeEntry.Flag Or &H40
+                    ScanCodeEntry.Flag = ScanCodeEntry.Flag Or &HC0
                 End If
                 If chkPS2Set12E0.Checked = True Then
                     ScanCodeEntry.Flag = ScanCodeEntry.Flag Or &H8

@@ -230,7 +230,7 @@ Partial Class FrmFormatAB
         Me.mnuImportMatrixFrom.Text = "&Import Matrix0 to Matrix3 From..."
         Me.mnuClose.Index = 6
         Me.mnuClose.MergeOrder = 4
-        Me.mnuClose.Shortcut = System.Windows.Forms.Shortcut.CtrlC
+        Me.mnuClose.Shortcut = System.Windows.Forms.Shortcut.None
         Me.mnuClose.Text = "-"
         Me.mnuExit.Index = 7
         Me.mnuExit.MergeOrder = 99

@@ -201,7 +201,7 @@ Partial Class FrmFormatAB
         '
         'btnClearMatrix1
         '
-        Me.btnClearMatrix1.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix1.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix1.Location = New System.Drawing.Point(86, 620)
         Me.btnClearMatrix1.Name = "btnClearMatrix1"
         Me.btnClearMatrix1.Size = New System.Drawing.Size(131, 26)

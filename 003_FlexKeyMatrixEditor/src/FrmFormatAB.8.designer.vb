@@ -475,7 +475,7 @@ Partial Class FrmFormatAB
         '
         'btnClearMatrix3
         '
-        btnClearMatrix3.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        btnClearMatrix3.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         btnClearMatrix3.Location = New System.Drawing.Point(86, 620)
         btnClearMatrix3.Name = "btnClearMatrix3"
         btnClearMatrix3.Size = New System.Drawing.Size(131, 26)

@@ -638,7 +638,7 @@ Partial Public Class FrmFormatAB
         '
         'btnClearMatrix0
         '
-        Me.btnClearMatrix0.AccessibleRole = System.Windows.Forms.AccessibleRole.TitleBar
+        Me.btnClearMatrix0.AccessibleRole = System.Windows.Forms.AccessibleRole.PushButton
         Me.btnClearMatrix0.Location = New System.Drawing.Point(86, 620)
         Me.btnClearMatrix0.Name = "btnClearMatrix0"
         Me.btnClearMatrix0.Size = New System.Drawing.Size(131, 26)
