@@ -14,7 +14,7 @@ Public Class UCHexTextBox
         End Get
         Set(ByVal Value As Long)
             txtInput.Text = ValueToHex(Value)
-            lValue = CInt("&H" & txtInput.Text)
+            lValue = CLng("&H" & txtInput.Text)
         End Set
     End Property
 
@@ -32,7 +32,7 @@ Public Class UCHexTextBox
             Else
                 ' A non-hex character makes the conversion throw, and the Catch puts back the
                 ' last good value.
-                lValue = CInt("&H" & txtInput.Text)
+                lValue = CLng("&H" & txtInput.Text)
             End If
         Catch ex As Exception
             Dim selStart As Integer = txtInput.SelectionStart()
