@@ -198,6 +198,7 @@ Public Class UCFABMacroKey
                     pnlMacro.Visible = True
                     pnlNormal.Visible = False
                 Else    'Normal Key
+                    KeyType = eKeyType.NormalKey
                     ' When Flag has both top bits set, it reaches this branch with &H40 set, and
                     ' that adds the E0 prefix to the Set3 code.
                     lblNormalControl.Text = Hex(ScanCodeEntry.Flag)
@@ -210,8 +211,10 @@ Public Class UCFABMacroKey
                             lblUSBCode.Text = "Pg1"
                         Case &H80
                             lblUSBCode.Text = "PgC"
+                        Case &HC0
+                            lblUSBCode.Text = ""
                     End Select
-                    lblUSBCode.Text = lblUSBCode.Text + " - " + Hex(ScanCodeEntry.USBCode1 And &H3F) + Hex(ScanCodeEntry.USBCode0)
+                    lblUSBCode.Text = lblUSBCode.Text + " - " + Hex(ScanCodeEntry.USBCode1 And &H3F) + Hex(ScanCodeEntry.USBCode0).PadLeft(2, "0"c)
                     ' A nonzero masked value counts as True here.
                     If (ScanCodeEntry.Flag And &H40) Then   'PS2Code E0
                         lblPS2Set3Code.Text = "E0 " + Hex(ScanCodeEntry.PS2Set3Code)
@@ -240,12 +243,14 @@ Public Class UCFABMacroKey
     ''' Only the ScanCodeEntry for this index is handed to the simple dialog.
     ''' </summary>
     Private Sub btnEdit_Click(sender As Object, e As EventArgs) Handles btnEdit.Click
+        If Common.FormatABG Is Nothing Then Exit Sub
         Dim FrmEdit As New FrmEditMacroFunc
         FrmEdit.ScanCodeEntry = Common.FormatABG.ScanCodeTable(Me.Tag)
         ' An extended macro spans several entries, so it goes to the multi-entry editor instead of
         ' the single-entry one.
         If (FrmEdit.ScanCodeEntry.Flag And &HC0) = &H80 Then    'Ext Macro
             If (FrmEdit.ScanCodeEntry.Flag And &HF) > 5 Then
+                FrmEdit.Dispose()
                 btnExtMacro_Click(Nothing, Nothing)
                 Exit Sub
             End If
@@ -256,6 +261,7 @@ Public Class UCFABMacroKey
             LoadData()
             RaiseEvent DefinitionChanged(Me, EventArgs.Empty)
         End If
+        FrmEdit.Dispose()
     End Sub
 
     ''' <summary>
@@ -263,6 +269,7 @@ Public Class UCFABMacroKey
     ''' continuations.
     ''' </summary>
     Private Sub btnExtMacro_Click(sender As Object, e As EventArgs) Handles btnExtMacro.Click
+        If Common.FormatABG Is Nothing Then Exit Sub
         Dim FrmExt As New FrmEditMacroExt
         FrmExt.ScanCodeEntry(0) = Common.FormatABG.ScanCodeTable(Me.Tag)
         ' Each guard keeps Tag plus the offset at 255 or below. For example, Tag 253 loads entries
@@ -284,5 +291,6 @@ Public Class UCFABMacroKey
             LoadData()
             RaiseEvent DefinitionChanged(Me, EventArgs.Empty)
         End If
+        FrmExt.Dispose()
     End Sub
 End Class

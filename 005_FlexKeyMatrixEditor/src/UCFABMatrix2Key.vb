@@ -38,6 +38,7 @@ Public Class UCFABMatrix2Key
         IsInInit = False
     End Sub
     Private Sub cboKey_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cboKey.Enter
+        If FormatABG Is Nothing Then Exit Sub
         Dim KeyCode As Integer
         Dim I As Integer
         IsInInit = True

@@ -28,6 +28,25 @@ Public Class KeyEditTests
                              End Sub)
             Row.btnEdit.PerformClick()
             Assert.Equal(Before, ImageOf(Common.FormatABG))
+
+            ' A normal key with the Set3 E0 prefix stays a normal key, and reopens as one.
+            AnswerNextDialog(Sub(Dialog)
+                                 Dim Edit As FrmEditMacroFunc = Dialog
+                                 Edit.rbNormalKey.Checked = True
+                                 Edit.chkPS2Set3E0.Checked = True
+                                 Edit.hexPS2Set3.Value = &H12
+                                 Edit.btnOK.PerformClick()
+                             End Sub)
+            Row.btnEdit.PerformClick()
+            Assert.Equal("E0 12", Row.lblPS2Set3Code.Text)
+            Dim Reopened As Boolean
+            AnswerNextDialog(Sub(Dialog)
+                                 Dim Edit As FrmEditMacroFunc = Dialog
+                                 Reopened = Edit.rbNormalKey.Checked AndAlso Edit.chkPS2Set3E0.Checked
+                                 Edit.btnCancel.PerformClick()
+                             End Sub)
+            Row.btnEdit.PerformClick()
+            Assert.True(Reopened)
         End Using
     End Sub
 
@@ -70,6 +89,26 @@ Public Class KeyEditTests
             Assert.True(Shown)
             Assert.Equal(Before, ImageOf(Common.FormatABG))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub KeyControlsDoNothingWhileNoConfigurationIsLoaded()
+        Dim Saved As CFormatAB = Common.FormatABG
+        Common.FormatABG = Nothing
+        Try
+            Using Holder As New Form()
+                Dim Row As New UCFABMacroKey With {.Tag = "130"}
+                Dim Key As New UCFABMatrix0Key With {.Tag = "0", .Top = 40}
+                Holder.Controls.AddRange(New Control() {Row, Key})
+                Holder.Show()
+                Row.btnEdit.PerformClick()
+                Row.btnExtMacro.PerformClick()
+                Key.cboKey.Focus()
+                Assert.Equal(0, Key.cboKey.Items.Count)
+            End Using
+        Finally
+            Common.FormatABG = Saved
+        End Try
     End Sub
 
     <Fact>

@@ -26,7 +26,7 @@ Public Class MainWindowTests
             Assert.Equal(&HAB, Form.hexFormatID.Value)
             Assert.Equal(0, Form.hexMfrData7.Value)
             Assert.Equal("No Key", Form.UcfabMatrix0Key1.cboKey.Text)
-            Assert.Equal("Pg7 - 00", Form.UcfabMacroKey118.lblUSBCode.Text)
+            Assert.Equal("Pg7 - 000", Form.UcfabMacroKey118.lblUSBCode.Text)
         End Using
     End Sub
 
@@ -82,6 +82,10 @@ Public Class MainWindowTests
         Using Form As FrmFormatAB = ShowMainWindow()
             Form.OpenFile(Path)
             Form.hexMfrData5.txtInput.Text = "5A"
+            ' Ctrl+C in a hex box is left to the box: no menu item takes it.
+            Dim Keys As Reflection.MethodInfo = GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim Taken As Boolean = Keys.Invoke(Form.hexMfrData5.txtInput, New Object() {New Message(), Windows.Forms.Keys.Control Or Windows.Forms.Keys.C})
+            Assert.False(Taken)
             Form.chkPWMAutoKeyOn.Checked = False
             Form.cboRFnMode.SelectedIndex = 0
             ' Choosing a key: the list fills when it gets the focus. UcfabMatrix1Key1 is position 0.
