@@ -83,8 +83,8 @@ Public Class MainWindowTests
             Form.OpenFile(Path)
             Form.hexMfrData5.txtInput.Text = "5A"
             ' Ctrl+C in a hex box is left to the box: no menu item takes it.
-            Dim Keys As Reflection.MethodInfo = GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-            Dim Taken As Boolean = Keys.Invoke(Form.hexMfrData5.txtInput, New Object() {New Message(), Windows.Forms.Keys.Control Or Windows.Forms.Keys.C})
+            Dim ProcessCmdKey As Reflection.MethodInfo = GetType(Control).GetMethod("ProcessCmdKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim Taken As Boolean = ProcessCmdKey.Invoke(Form.hexMfrData5.txtInput, New Object() {New Message(), Keys.Control Or Keys.C})
             Assert.False(Taken)
             Form.chkPWMAutoKeyOn.Checked = False
             Form.cboRFnMode.SelectedIndex = 0
