@@ -5,7 +5,7 @@ Partial Class FrmFormatAB
     'Può essere modificata in MODALITA' PROGETTAZIONE.  
     'Non modificarla nell'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeMatrix0Keys()
         '
         'UcfabMatrix0Key33
         '

@@ -5,7 +5,7 @@ Partial Class FrmFormatAB
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart11()
+    Private Sub InitializeMacroKeys5AndForm()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmFormatAB))
         Me.UcfabMacroKey109.Size = New System.Drawing.Size(1067, 28)
         Me.UcfabMacroKey109.TabIndex = 177

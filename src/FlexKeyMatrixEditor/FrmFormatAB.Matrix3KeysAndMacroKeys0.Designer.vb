@@ -2,7 +2,7 @@ Partial Public Class FrmFormatAB
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart9()
+    Private Sub InitializeMatrix3KeysAndMacroKeys0()
         Me.UcfabMatrix3Key127.Size = New System.Drawing.Size(134, 28)
         Me.UcfabMatrix3Key127.TabIndex = 231
         Me.UcfabMatrix3Key127.Tag = "79"

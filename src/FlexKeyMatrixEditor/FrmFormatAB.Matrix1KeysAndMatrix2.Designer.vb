@@ -2,7 +2,7 @@ Partial Class FrmFormatAB
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeMatrix1KeysAndMatrix2()
         '
         'UcfabMatrix1Key81
         '

@@ -2,7 +2,7 @@ Partial Class FrmFormatAB
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart8()
+    Private Sub InitializeMatrix2KeysAndMatrix3()
         '
         'UcfabMatrix2Key39
         '

@@ -5,7 +5,7 @@ Partial Class FrmFormatAB
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart10()
+    Private Sub InitializeMacroKeys1To4()
         'UcfabMacroKey14
         Me.UcfabMacroKey14.Location = New System.Drawing.Point(13, 393)
         Me.UcfabMacroKey14.Name = "UcfabMacroKey14"

@@ -2,7 +2,7 @@ Partial Public Class FrmFormatAB
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeSpecialFunctionsAndMatrix0()
         Me.Label240.TabIndex = 30
         Me.Label240.Text = " (1 Hex)"
         Me.Label240.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

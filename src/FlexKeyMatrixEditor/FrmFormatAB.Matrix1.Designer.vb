@@ -5,7 +5,7 @@ Partial Class FrmFormatAB
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart5()
+    Private Sub InitializeMatrix1()
         Me.tpgMatrix1.Controls.Add(Me.Label126)
         Me.tpgMatrix1.Controls.Add(Me.Label127)
         Me.tpgMatrix1.Controls.Add(Me.Label128)

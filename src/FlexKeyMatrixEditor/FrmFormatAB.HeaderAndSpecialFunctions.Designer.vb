@@ -4,7 +4,7 @@ Partial Public Class FrmFormatAB
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
+    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeHeaderAndSpecialFunctions()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(FrmFormatAB))
         Me.UcfabMacroKey138 = New FlexKeyMatrixEditor.UCFABMacroKey
         Me.MainMenu1 = New System.Windows.Forms.MainMenu(Me.components)
