@@ -221,40 +221,39 @@ Public Class CFormatAB
         'Return 0 "equal"
 
         'Declare local variables
-        Dim CopyToObj As CFormatAB = DirectCast(obj, CFormatAB)
-        Dim MatrixRow As Integer = 0
+        Dim CompareToObj As CFormatAB = DirectCast(obj, CFormatAB)
         Dim i As Integer
 
         'Compare header
-        If Header.FormatID <> CopyToObj.Header.FormatID Then
+        If Header.FormatID <> CompareToObj.Header.FormatID Then
             ' CompareTo returns only 0 or 1, never a negative value. It is an equality test,
             ' not an ordering, so it does not suit sorting. It returns at the first differing
             ' field, checked in file order.
             Return 1
         Else
             For i = 0 To conHeaderReserved0ByteNum - 1
-                If Header.Reserved0(i) <> CopyToObj.Header.Reserved0(i) Then
+                If Header.Reserved0(i) <> CompareToObj.Header.Reserved0(i) Then
                     Return 1
                 End If
             Next
             For i = 0 To conMfrDataByteNum - 1
-                If Header.MfrData(i) <> CopyToObj.Header.MfrData(i) Then
+                If Header.MfrData(i) <> CompareToObj.Header.MfrData(i) Then
                     Return 1
                 End If
             Next
             For i = 0 To conHeaderReserved1ByteNum - 1
-                If Header.Reserved1(i) <> CopyToObj.Header.Reserved1(i) Then
+                If Header.Reserved1(i) <> CompareToObj.Header.Reserved1(i) Then
                     Return 1
                 End If
             Next
-            If Header.DebounceDownTime <> CopyToObj.Header.DebounceDownTime Then
+            If Header.DebounceDownTime <> CompareToObj.Header.DebounceDownTime Then
                 Return 1
             End If
-            If Header.DebounceUpTime <> CopyToObj.Header.DebounceUpTime Then
+            If Header.DebounceUpTime <> CompareToObj.Header.DebounceUpTime Then
                 Return 1
             End If
             For i = 0 To conHeaderReserved2ByteNum - 1
-                If Header.Reserved2(i) <> CopyToObj.Header.Reserved2(i) Then
+                If Header.Reserved2(i) <> CompareToObj.Header.Reserved2(i) Then
                     Return 1
                 End If
             Next
@@ -262,67 +261,67 @@ Public Class CFormatAB
 
         ' RFnMode is compared in its in-memory form (2 or 3), not the file form (128 or 129),
         ' because Load converts it before storing it.
-        If (SFuncControl.LFnMode <> CopyToObj.SFuncControl.LFnMode) Or _
-           (SFuncControl.RFnMode <> CopyToObj.SFuncControl.RFnMode) Then
+        If (SFuncControl.LFnMode <> CompareToObj.SFuncControl.LFnMode) Or _
+           (SFuncControl.RFnMode <> CompareToObj.SFuncControl.RFnMode) Then
             Return 1
         End If
 
         'Compare state table settings
-        If (SFuncControl.GPOPowerOnState <> CopyToObj.SFuncControl.GPOPowerOnState) Or _
-           (SFuncControl.GPOConfig0 <> CopyToObj.SFuncControl.GPOConfig0) Or _
-           (SFuncControl.GPOConfig1 <> CopyToObj.SFuncControl.GPOConfig1) Then
+        If (SFuncControl.GPOPowerOnState <> CompareToObj.SFuncControl.GPOPowerOnState) Or _
+           (SFuncControl.GPOConfig0 <> CompareToObj.SFuncControl.GPOConfig0) Or _
+           (SFuncControl.GPOConfig1 <> CompareToObj.SFuncControl.GPOConfig1) Then
             Return 1
         End If
 
         'Comapre SCO table settings
-        If (SFuncControl.SCOStateNum <> CopyToObj.SFuncControl.SCOStateNum) Or _
-           (SFuncControl.SCOPowerOnState <> CopyToObj.SFuncControl.SCOPowerOnState) Or _
-           (SFuncControl.SCOGPOMask <> CopyToObj.SFuncControl.SCOGPOMask) Then
+        If (SFuncControl.SCOStateNum <> CompareToObj.SFuncControl.SCOStateNum) Or _
+           (SFuncControl.SCOPowerOnState <> CompareToObj.SFuncControl.SCOPowerOnState) Or _
+           (SFuncControl.SCOGPOMask <> CompareToObj.SFuncControl.SCOGPOMask) Then
             Return 1
         Else
             For i = 0 To conSCOStateTableSize - 1
-                If SFuncControl.SCOStateTable(i) <> CopyToObj.SFuncControl.SCOStateTable(i) Then
+                If SFuncControl.SCOStateTable(i) <> CompareToObj.SFuncControl.SCOStateTable(i) Then
                     Return 1
                 End If
             Next i
         End If
 
         'Compare PWM table settings
-        If (SFuncControl.PWMPeriod <> CopyToObj.SFuncControl.PWMPeriod) Or _
-           (SFuncControl.PWMLevelNum <> CopyToObj.SFuncControl.PWMLevelNum) Or _
-           (SFuncControl.PWMPowerOnLevel <> CopyToObj.SFuncControl.PWMPowerOnLevel) Or _
-           (SFuncControl.PWMAutoOffTimeHigh <> CopyToObj.SFuncControl.PWMAutoOffTimeHigh) Or _
-           (SFuncControl.PWMAutoOffTimeMid <> CopyToObj.SFuncControl.PWMAutoOffTimeMid) Or _
-           (SFuncControl.PWMAutoOffTimeLow <> CopyToObj.SFuncControl.PWMAutoOffTimeLow) Then
+        If (SFuncControl.PWMPeriod <> CompareToObj.SFuncControl.PWMPeriod) Or _
+           (SFuncControl.PWMLevelNum <> CompareToObj.SFuncControl.PWMLevelNum) Or _
+           (SFuncControl.PWMPowerOnLevel <> CompareToObj.SFuncControl.PWMPowerOnLevel) Or _
+           (SFuncControl.PWMAutoOffTimeHigh <> CompareToObj.SFuncControl.PWMAutoOffTimeHigh) Or _
+           (SFuncControl.PWMAutoOffTimeMid <> CompareToObj.SFuncControl.PWMAutoOffTimeMid) Or _
+           (SFuncControl.PWMAutoOffTimeLow <> CompareToObj.SFuncControl.PWMAutoOffTimeLow) Then
             Return 1
         Else
             For i = 0 To conPWMLevelTableSize - 1
-                If SFuncControl.PWMLevelTable(i) <> CopyToObj.SFuncControl.PWMLevelTable(i) Then
+                If SFuncControl.PWMLevelTable(i) <> CompareToObj.SFuncControl.PWMLevelTable(i) Then
                     Return 1
                 End If
             Next i
         End If
 
         'Compare Scroll table settings
-        If SFuncControl.LEDInverted <> CopyToObj.SFuncControl.LEDInverted Then
+        If SFuncControl.LEDInverted <> CompareToObj.SFuncControl.LEDInverted Then
             Return 1
         Else
             For i = 0 To conSFuncControlReserved0ByteNum - 1
-                If SFuncControl.Reserved0(i) <> CopyToObj.SFuncControl.Reserved0(i) Then
+                If SFuncControl.Reserved0(i) <> CompareToObj.SFuncControl.Reserved0(i) Then
                     Return 1
                 End If
             Next
         End If
 
         'Compare Macro table settings.
-        If SFuncControl.SuspendControl <> CopyToObj.SFuncControl.SuspendControl Then
+        If SFuncControl.SuspendControl <> CompareToObj.SFuncControl.SuspendControl Then
             Return 1
         End If
-        If SFuncControl.EmergencyLEDAutoOffTime <> CopyToObj.SFuncControl.EmergencyLEDAutoOffTime Then
+        If SFuncControl.EmergencyLEDAutoOffTime <> CompareToObj.SFuncControl.EmergencyLEDAutoOffTime Then
             Return 1
         Else
             For i = 0 To conSFuncControlReserved1ByteNum - 1
-                If SFuncControl.Reserved1(i) <> CopyToObj.SFuncControl.Reserved1(i) Then
+                If SFuncControl.Reserved1(i) <> CompareToObj.SFuncControl.Reserved1(i) Then
                     Return 1
                 End If
             Next
@@ -330,22 +329,22 @@ Public Class CFormatAB
 
         'Scan code matrices.
         For i = 0 To conMatrixSize - 1
-            If Matrix0(i) <> CopyToObj.Matrix0(i) Then
+            If Matrix0(i) <> CompareToObj.Matrix0(i) Then
                 Return 1
             End If
         Next
         For i = 0 To conMatrixSize - 1
-            If Matrix1(i) <> CopyToObj.Matrix1(i) Then
+            If Matrix1(i) <> CompareToObj.Matrix1(i) Then
                 Return 1
             End If
         Next
         For i = 0 To conMatrixSize - 1
-            If Matrix2(i) <> CopyToObj.Matrix2(i) Then
+            If Matrix2(i) <> CompareToObj.Matrix2(i) Then
                 Return 1
             End If
         Next
         For i = 0 To conMatrixSize - 1
-            If Matrix3(i) <> CopyToObj.Matrix3(i) Then
+            If Matrix3(i) <> CompareToObj.Matrix3(i) Then
                 Return 1
             End If
         Next
@@ -354,48 +353,48 @@ Public Class CFormatAB
         For i = 0 To conScanCodeTableSize - 1
             ' Each entry is compared byte by byte over the same six fields that Load reads and
             ' Save writes. Two distinct entry objects with equal bytes count as equal.
-            If (ScanCodeTable(i).Flag <> CopyToObj.ScanCodeTable(i).Flag) _
-               Or (ScanCodeTable(i).USBCode1 <> CopyToObj.ScanCodeTable(i).USBCode1) _
-               Or (ScanCodeTable(i).USBCode0 <> CopyToObj.ScanCodeTable(i).USBCode0) _
-               Or (ScanCodeTable(i).PS2Set1Code <> CopyToObj.ScanCodeTable(i).PS2Set1Code) _
-               Or (ScanCodeTable(i).PS2Set2Code <> CopyToObj.ScanCodeTable(i).PS2Set2Code) _
-               Or (ScanCodeTable(i).PS2Set3Code <> CopyToObj.ScanCodeTable(i).PS2Set3Code) Then
+            If (ScanCodeTable(i).Flag <> CompareToObj.ScanCodeTable(i).Flag) _
+               Or (ScanCodeTable(i).USBCode1 <> CompareToObj.ScanCodeTable(i).USBCode1) _
+               Or (ScanCodeTable(i).USBCode0 <> CompareToObj.ScanCodeTable(i).USBCode0) _
+               Or (ScanCodeTable(i).PS2Set1Code <> CompareToObj.ScanCodeTable(i).PS2Set1Code) _
+               Or (ScanCodeTable(i).PS2Set2Code <> CompareToObj.ScanCodeTable(i).PS2Set2Code) _
+               Or (ScanCodeTable(i).PS2Set3Code <> CompareToObj.ScanCodeTable(i).PS2Set3Code) Then
                 Return 1
             End If
         Next
 
         'PS/2 set 3 key type table.
         For i = 0 To conPS2Set3KeyTypeTableSize - 1
-            If PS2Set3KeyTypeTypematic(i) <> CopyToObj.PS2Set3KeyTypeTypematic(i) Then
+            If PS2Set3KeyTypeTypematic(i) <> CompareToObj.PS2Set3KeyTypeTypematic(i) Then
                 Return 1
             End If
         Next
         For i = 0 To conPS2Set3KeyTypeTableSize - 1
-            If PS2Set3KeyTypeMakeOnly(i) <> CopyToObj.PS2Set3KeyTypeMakeOnly(i) Then
+            If PS2Set3KeyTypeMakeOnly(i) <> CompareToObj.PS2Set3KeyTypeMakeOnly(i) Then
                 Return 1
             End If
         Next
 
         'Ext PS/2 --> SK Key Table.
         For i = 0 To conExtPS2CodeToSKeySize - 1
-            If ExtPS2CodeToSKey(i) <> CopyToObj.ExtPS2CodeToSKey(i) Then
+            If ExtPS2CodeToSKey(i) <> CompareToObj.ExtPS2CodeToSKey(i) Then
                 Return 1
             End If
         Next
         For i = 0 To conExtPS2E0CodeToSKeySize - 1
-            If ExtPS2E0CodeToSKey(i) <> CopyToObj.ExtPS2E0CodeToSKey(i) Then
+            If ExtPS2E0CodeToSKey(i) <> CompareToObj.ExtPS2E0CodeToSKey(i) Then
                 Return 1
             End If
         Next
 
         'Ghost disabled flags.
         For i = 0 To conGhostDisabledFlagByteSize - 1
-            If GhostDisabledFlagByte(i) <> CopyToObj.GhostDisabledFlagByte(i) Then
+            If GhostDisabledFlagByte(i) <> CompareToObj.GhostDisabledFlagByte(i) Then
                 Return 1
             End If
         Next
         For i = 0 To conUnusedByteNum - 1
-            If Unused(i) <> CopyToObj.Unused(i) Then
+            If Unused(i) <> CompareToObj.Unused(i) Then
                 Return 1
             End If
         Next
@@ -421,8 +420,6 @@ Public Class CFormatAB
     '09/01/2010 - Created method.
     '*******************************************************************************
     Public Sub Load(ByVal dataStream As Stream)
-        Dim tmpByteArray(1) As Byte
-
         If dataStream.Length < conFileSize Then
         End If
 
@@ -550,7 +547,6 @@ Public Class CFormatAB
         ' so if it overwrites a longer existing stream, that stream's bytes past the 2560
         ' written ones stay in place.
         Dim structWriter As BinaryWriter = New BinaryWriter(dataStream)
-        Dim curPos As Integer = CInt(dataStream.Position)
 
         'Write header.
         structWriter.Write(Header.FormatID)

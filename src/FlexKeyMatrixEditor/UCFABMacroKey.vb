@@ -14,7 +14,6 @@ Public Class UCFABMacroKey
         ExtMacroKey
         ExtMacroCont
     End Enum
-    Private IsInInit As Boolean
     Public KeyType As eKeyType
 
     ''' <summary>
