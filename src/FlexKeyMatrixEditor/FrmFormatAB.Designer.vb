@@ -2234,7 +2234,7 @@ Partial Class FrmFormatAB
     Friend WithEvents mnuSaveAs As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem
     Friend WithEvents mnuImportMatrixFrom As System.Windows.Forms.MenuItem
-    Friend WithEvents mnuClose As System.Windows.Forms.MenuItem
+    Friend WithEvents mnuExitSeparator As System.Windows.Forms.MenuItem
     Friend WithEvents mnuExit As System.Windows.Forms.MenuItem
     Friend WithEvents mnuHelp As System.Windows.Forms.MenuItem
     Friend WithEvents mnuAbout As System.Windows.Forms.MenuItem

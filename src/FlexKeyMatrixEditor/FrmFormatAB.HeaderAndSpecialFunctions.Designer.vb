@@ -15,7 +15,7 @@ Partial Public Class FrmFormatAB
         Me.mnuSaveAs = New System.Windows.Forms.MenuItem
         Me.MenuItem3 = New System.Windows.Forms.MenuItem
         Me.mnuImportMatrixFrom = New System.Windows.Forms.MenuItem
-        Me.mnuClose = New System.Windows.Forms.MenuItem
+        Me.mnuExitSeparator = New System.Windows.Forms.MenuItem
         Me.mnuExit = New System.Windows.Forms.MenuItem
         Me.mnuHelp = New System.Windows.Forms.MenuItem
         Me.mnuAbout = New System.Windows.Forms.MenuItem

@@ -204,7 +204,7 @@ Partial Class FrmFormatAB
         Me.UcfabMacroKey138.Tag = "143"
         Me.MainMenu1.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuFile, Me.mnuHelp})
         Me.mnuFile.Index = 0
-        Me.mnuFile.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuNew, Me.mnuOpen, Me.mnuSave, Me.mnuSaveAs, Me.MenuItem3, Me.mnuImportMatrixFrom, Me.mnuClose, Me.mnuExit})
+        Me.mnuFile.MenuItems.AddRange(New System.Windows.Forms.MenuItem() {Me.mnuNew, Me.mnuOpen, Me.mnuSave, Me.mnuSaveAs, Me.MenuItem3, Me.mnuImportMatrixFrom, Me.mnuExitSeparator, Me.mnuExit})
         Me.mnuFile.MergeType = System.Windows.Forms.MenuMerge.MergeItems
         Me.mnuFile.Text = "&File"
         Me.mnuNew.Index = 0
@@ -228,10 +228,10 @@ Partial Class FrmFormatAB
         Me.MenuItem3.Text = "-"
         Me.mnuImportMatrixFrom.Index = 5
         Me.mnuImportMatrixFrom.Text = "&Import Matrix0 to Matrix3 From..."
-        Me.mnuClose.Index = 6
-        Me.mnuClose.MergeOrder = 4
-        Me.mnuClose.Shortcut = System.Windows.Forms.Shortcut.None
-        Me.mnuClose.Text = "-"
+        Me.mnuExitSeparator.Index = 6
+        Me.mnuExitSeparator.MergeOrder = 4
+        Me.mnuExitSeparator.Shortcut = System.Windows.Forms.Shortcut.None
+        Me.mnuExitSeparator.Text = "-"
         Me.mnuExit.Index = 7
         Me.mnuExit.MergeOrder = 99
         Me.mnuExit.Text = "E&xit"
